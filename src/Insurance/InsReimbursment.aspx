@@ -1,0 +1,143 @@
+<%@ Page Title="" Language="VB" AutoEventWireup="false" MasterPageFile="~/Insurance/InsHome.master" CodeFile="InsReimbursment.aspx.vb" Inherits="Insurance_InsReimbursment" %>
+
+<asp:Content ContentPlaceHolderID="Masterhead" runat="Server">
+    <script type="text/javascript">
+        $(document).ready(function () {
+            $.session.set("CURRENTSCREENNAME", "InsReimburement");
+            $("#txtFDate").datepicker(
+            {
+                dateFormat: 'dd/mm/yy',
+                showTimepicker: false,
+                minDate: null || (Date())
+            });
+
+            $("#txtTDate").datepicker(
+            {
+                dateFormat: 'dd/mm/yy',
+                showTimepicker: false,
+                minDate: null || (Date())
+            });
+
+            fSetDefaultDate();
+
+            $('#divPatientGrid').css("height", $('#SearchListDiv').height() - 68);
+            $('#txtSelectedDate').val('<%= DateTime.Today.ToString("dd MMM yyyy") %>');
+
+            //$('#txtSelectedDate').val('<%= DateTime.Today.ToString("dd-MM-yyyy") %>');
+
+        });
+
+    </script>
+
+</asp:Content>
+
+<asp:Content ContentPlaceHolderID="DoctorContentPlaceHolder" runat="Server">
+    <script type="text/javascript">
+        function fSetDefaultDate() {
+
+            $('#txtFDate').val('<%= DateTime.Today.ToString("dd/MM/yyyy") %>');
+        }
+
+    </script>
+
+    <div id="AppSearch" runat="server">
+                <asp:UpdatePanel ID="UpdatePanel1" runat="server" style="margin-top: 10px;">
+                    <ContentTemplate>
+                        <div class="RowBG">
+                        <table style="width: 97%; text-align: left">
+                            <tr>
+                                <td style="width: 2%">
+                                    <span id="Span3" runat="server" class="" style="margin-left: 3px; padding-right: 10px;
+                                        font-weight: bold; cursor: default;">From</span>
+                                </td>
+                                <td style="width: 4%">
+                                    <input id="txtFDate" runat="server" class="txtFDate" name="name0" style="width: 70px;"
+                                        tabindex="9" type="text" value="" placeholder="dd/mm/yyyy">
+                                </td>
+                                <td style="width: 6%; text-align: right">
+                                    <span id="Span4" runat="server" class="" style="margin-left: 3px; padding-right: 10px;
+                                        font-weight: bold; cursor: default;">To</span>
+                                </td>
+                                <td style="width: 4%">
+                                    <input id="txtTDate" runat="server" class="txtTDate" name="name1" style="width: 70px;"
+                                        tabindex="9" type="text" value="" placeholder="dd/mm/yyyy">
+                                </td>
+                                <td style="width: 10%; text-align: right">
+                                    <span id="Span1" runat="server" class="" style="margin-left: 3px; padding-right: 10px;
+                                        font-weight: bold; cursor: default;">Patient ID</span>
+                                </td>
+                                <td style="width: 15%">
+                                    <input id="txt_ptno" runat="server" class="txt_ptno" type="text" autocomplete="off"
+                                        tabindex="4" style="width: 98%;" clientidmode="Static" />
+                                    <input id="hidTPACode" runat="server" class="TPACODE" type="hidden" />
+                                </td>
+                                <td style="width: 9%; text-align: right">
+                                    <span id="Span2" runat="server" class="" style="margin-left: 3px; padding-right: 10px;
+                                        font-weight: bold; cursor: default;">Name</span>
+                                </td>
+                                <td style="width: 15%">
+                                    <input id="txtpatientname" runat="server" class="txtpatientname" type="text" autocomplete="off"
+                                        tabindex="5" style="width: 98%" clientidmode="Static" />
+                                    <input id="hidInsCode" runat="server" class="INSCODE" type="hidden" />
+                                </td>
+                                <td style="width: 8%; text-align: right;">
+                                    <span id="Span6" runat="server" class="" style="margin-left: 3px; padding-right: 10px;
+                                        font-weight: bold; cursor: default;">Bill #</span>
+                                </td>
+                                <td style="width: 8%">
+                                    <input id="txtBillno" runat="server" class="txtBillno" type="text" autocomplete="off"
+                                        tabindex="5" style="width: 75%" clientidmode="Static" />
+                                </td>
+                                
+                                <td style="width: 8%">
+                                    <input id="btnClear" runat="server" tabindex="7" type="button" value="Clear"
+                                        class="NewButton btnClear" style="width: 100px; float: left; margin-top: 1px; display: none"
+                                        onclick="return btnClear_onclick()" />
+                                    <input id="btnSearch0" runat="server" tabindex="7" type="button" value="Search"
+                                        class="Search NewButton" style="width: 60px; float: left; margin-top: 0px;" clientidmode="Static" />
+                                    <input type="hidden" id="hdnDateMode" runat="server" clientidmode="Static" />
+                                    <input type="button" id="btnrptclear" runat="server" clientidmode="Static"
+                                        style="display: none" />
+                                </td>
+                            </tr>
+                        </table>
+                            </div>
+                    </ContentTemplate>
+                </asp:UpdatePanel>
+            </div>
+            
+            <div id="DivContentClaims">
+            </div>
+            <div class="Clear">
+            </div>
+            
+            <asp:UpdateProgress ID="divLoadMessage" runat="server">
+                <ProgressTemplate>
+                    <div class="divLoadStatus">
+                        Processing.. Please Wait...
+                    </div>
+                </ProgressTemplate>
+            </asp:UpdateProgress>
+           <div id="divLoadStatus" class="divLoadStatus" style="display: none;">
+        Refreshing....</div>
+            <div id="SearchListDiv" runat="server" style="display: none; height: 500px;">
+                <div id="divPatientGrid" style="overflow: auto; width: 100%; height: 500px; padding: 15px 0px 0px 0px;">
+                    <!--border:1px solid rgb(185, 181, 181)-->
+                </div>
+            </div>
+      
+    <div style="width: 100%;">
+        <div style="clear: both;">
+        </div>
+        
+        <asp:UpdatePanel ID="UpdatePanelFooter" runat="server">
+            <ContentTemplate>
+                
+                
+                
+            </ContentTemplate>
+        </asp:UpdatePanel>
+         
+            <input id="hdnPeriodRange" type="hidden" runat="server" clientidmode="Static" />
+    </div>
+</asp:Content>
