@@ -44,11 +44,11 @@ Namespace ASP
         End Sub
 
         Private Sub __RenderContent1(ByVal __w As HtmlTextWriter, ByVal parameterContainer As Control)
-            Me.WriteUTF8ResourceString(__w, 0, 17841, True)
+            Me.WriteUTF8ResourceString(__w, 238, 680, True)
             __w.Write(DateTime.Today.ToString("dd MMM yyyy"))
             __w.Write("');" & vbCrLf & vbCrLf & "            //$('#txtSelectedDate').val('")
             __w.Write(DateTime.Today.ToString("dd-MM-yyyy"))
-            Me.WriteUTF8ResourceString(__w, 17841, 13784, True)
+            Me.WriteUTF8ResourceString(__w, 1053, 33, True)
         End Sub
 
         <DebuggerNonUserCode()>
@@ -286,7 +286,7 @@ Namespace ASP
             Dim nameLabel As HtmlGenericControl
             Dim patientName As HtmlInputText
             Dim parser As IParserAccessor = __ctrl
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(31625, 443, True))
+            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(1529, 238, True))
             fromLabel = Me.__BuildControlSpan3()
             parser.AddParsedSubObject(fromLabel)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                </td>" & vbCrLf & "                                <td style=""width: 4%"">" & vbCrLf & "                                    "))
@@ -343,7 +343,7 @@ Namespace ASP
             Me.UpdatePanel1 = ctrl
             ctrl.ContentTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf Me.__BuildControl__control2))
             ctrl.ID = "UpdatePanel1"
-            CType(ctrl, IAttributeAccessor).SetAttribute("style", "margin-top: 10px;")
+            If TypeOf CObj(ctrl) Is IAttributeAccessor Then CType(CObj(ctrl), IAttributeAccessor).SetAttribute("style", "margin-top: 10px;")
             Return ctrl
         End Function
 
@@ -438,17 +438,17 @@ Namespace ASP
         End Sub
 
         Private Sub __RenderContent2(ByVal __w As HtmlTextWriter, ByVal parameterContainer As Control)
-            Me.WriteUTF8ResourceString(__w, 32068, 1073, True)
+            Me.WriteUTF8ResourceString(__w, 1178, 107, True)
             __w.Write(DateTime.Today.ToString("dd/MM/yyyy"))
-            Me.WriteUTF8ResourceString(__w, 33141, 306, True)
+            Me.WriteUTF8ResourceString(__w, 1329, 34, True)
             parameterContainer.Controls(0).RenderControl(__w)
             __w.Write(vbCrLf & "            " & vbCrLf & "            <div id=""DivContentClaims"">" & vbCrLf & "            </div>" & vbCrLf & "            <div class=""Clear"">" & vbCrLf & "            </div>" & vbCrLf & "            " & vbCrLf & "            ")
             parameterContainer.Controls(1).RenderControl(__w)
             __w.Write(vbCrLf & "           <div id=""divLoadStatus"" class=""divLoadStatus"" style=""display: none;"">" & vbCrLf & "        Refreshing....</div>" & vbCrLf & "            ")
             parameterContainer.Controls(2).RenderControl(__w)
-            Me.WriteUTF8ResourceString(__w, 33447, 374, True)
+            Me.WriteUTF8ResourceString(__w, 7132, 106, True)
             parameterContainer.Controls(3).RenderControl(__w)
-            Me.WriteUTF8ResourceString(__w, 33821, 424, True)
+            Me.WriteUTF8ResourceString(__w, 7432, 23, True)
             parameterContainer.Controls(4).RenderControl(__w)
             __w.Write(vbCrLf & "    </div>" & vbCrLf)
         End Sub
