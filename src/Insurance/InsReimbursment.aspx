@@ -8,14 +8,14 @@
             {
                 dateFormat: 'dd/mm/yy',
                 showTimepicker: false,
-                minDate: null || (Date())
+                minDate: null || (new Date())
             });
 
             $("#txtTDate").datepicker(
             {
                 dateFormat: 'dd/mm/yy',
                 showTimepicker: false,
-                minDate: null || (Date())
+                minDate: null || (new Date())
             });
 
             fSetDefaultDate();
