@@ -44,11 +44,11 @@ Namespace ASP
         End Sub
 
         Private Sub __RenderContent1(ByVal __w As HtmlTextWriter, ByVal parameterContainer As Control)
-            Me.WriteUTF8ResourceString(__w, 238, 688, True)
+            Me.WriteUTF8ResourceString(__w, 238, 733, True)
             __w.Write(DateTime.Today.ToString("dd MMM yyyy"))
             __w.Write("');" & vbCrLf & vbCrLf & "            //$('#txtSelectedDate').val('")
             __w.Write(DateTime.Today.ToString("dd-MM-yyyy"))
-            Me.WriteUTF8ResourceString(__w, 1061, 33, True)
+            Me.WriteUTF8ResourceString(__w, 1106, 33, True)
         End Sub
 
         <DebuggerNonUserCode()>
@@ -286,7 +286,7 @@ Namespace ASP
             Dim nameLabel As HtmlGenericControl
             Dim patientName As HtmlInputText
             Dim parser As IParserAccessor = __ctrl
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(1537, 238, True))
+            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(3635, 238, True))
             fromLabel = Me.__BuildControlSpan3()
             parser.AddParsedSubObject(fromLabel)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                </td>" & vbCrLf & "                                <td style=""width: 4%"">" & vbCrLf & "                                    "))
@@ -438,17 +438,17 @@ Namespace ASP
         End Sub
 
         Private Sub __RenderContent2(ByVal __w As HtmlTextWriter, ByVal parameterContainer As Control)
-            Me.WriteUTF8ResourceString(__w, 1186, 107, True)
+            Me.WriteUTF8ResourceString(__w, 1231, 107, True)
             __w.Write(DateTime.Today.ToString("dd/MM/yyyy"))
-            Me.WriteUTF8ResourceString(__w, 1337, 34, True)
+            Me.WriteUTF8ResourceString(__w, 1382, 2087, True)
             parameterContainer.Controls(0).RenderControl(__w)
             __w.Write(vbCrLf & "            " & vbCrLf & "            <div id=""DivContentClaims"">" & vbCrLf & "            </div>" & vbCrLf & "            <div class=""Clear"">" & vbCrLf & "            </div>" & vbCrLf & "            " & vbCrLf & "            ")
             parameterContainer.Controls(1).RenderControl(__w)
             __w.Write(vbCrLf & "           <div id=""divLoadStatus"" class=""divLoadStatus"" style=""display: none;"">" & vbCrLf & "        Refreshing....</div>" & vbCrLf & "            ")
             parameterContainer.Controls(2).RenderControl(__w)
-            Me.WriteUTF8ResourceString(__w, 7140, 106, True)
+            Me.WriteUTF8ResourceString(__w, 9238, 106, True)
             parameterContainer.Controls(3).RenderControl(__w)
-            Me.WriteUTF8ResourceString(__w, 7440, 23, True)
+            Me.WriteUTF8ResourceString(__w, 9538, 23, True)
             parameterContainer.Controls(4).RenderControl(__w)
             __w.Write(vbCrLf & "    </div>" & vbCrLf)
         End Sub

@@ -19,6 +19,7 @@
             });
 
             fSetDefaultDate();
+            $('#btnSearch0').click(fSearch);
 
             $('#divPatientGrid').css("height", $('#SearchListDiv').height() - 68);
             $('#txtSelectedDate').val('<%= DateTime.Today.ToString("dd MMM yyyy") %>');
@@ -36,6 +37,48 @@
         function fSetDefaultDate() {
 
             $('#txtFDate').val('<%= DateTime.Today.ToString("dd/MM/yyyy") %>');
+        }
+
+        function fSearch() {
+            $('#divLoadStatus').show();
+            $.ajax({
+                type: "POST",
+                url: "InsReimbursment.aspx/SearchClaims",
+                contentType: "application/json; charset=utf-8",
+                dataType: "json",
+                data: JSON.stringify({ fromDate: $('#txtFDate').val(), toDate: $('#txtTDate').val(), patientId: $('#txt_ptno').val(),
+                    patientName: $('#txtpatientname').val(), billNo: $('#txtBillno').val() }),
+                success: function (response) { fFillGrid(response.d); },
+                error: function (xhr) { $('#divPatientGrid').text(xhr.responseJSON ? xhr.responseJSON.Message : xhr.statusText); },
+                complete: function () {
+                    $('#divLoadStatus').hide();
+                    $('#SearchListDiv').show();
+                }
+            });
+        }
+
+        function fFillGrid(claims) {
+            if (claims.length == 0) {
+                $('#divPatientGrid').text('No records found');
+                return;
+            }
+            var columns = { BILLNO: 'Bill #', BILLDATE: 'Bill Date', PATIENTID: 'Patient ID', PATIENTNAME: 'Name',
+                INSCODE: 'Insurance Code', TPACODE: 'TPA Code', BILLAMOUNT: 'Bill Amount' };
+            var table = $('<table style="width: 97%; text-align: left"></table>');
+            var header = $('<tr></tr>').appendTo(table);
+            $.each(columns, function (name, title) { $('<th></th>').text(title).appendTo(header); });
+            $.each(claims, function (i, claim) {
+                var row = $('<tr></tr>').appendTo(table);
+                $.each(columns, function (name) { $('<td></td>').text(claim[name]).appendTo(row); });
+            });
+            $('#divPatientGrid').empty().append(table);
+        }
+
+        function btnClear_onclick() {
+            $('#txtFDate, #txtTDate, #txt_ptno, #txtpatientname, #txtBillno').val('');
+            $('#divPatientGrid').empty();
+            $('#SearchListDiv').hide();
+            return false;
         }
 
     </script>
