@@ -10,7 +10,8 @@ for x in s: x.bind(("127.0.0.1", 0))
 print(*(x.getsockname()[1] for x in s))')
 PORT=$PORT FASTCGI_PORT=$FASTCGI_PORT bash start.sh & site=$!
 trap 'kill $site 2>/dev/null; wait $site || true' EXIT
-until curl -sf -o /dev/null "http://127.0.0.1:$PORT/Insurance/InsReimbursment.aspx"; do
+for _ in $(seq 120); do
+    curl -sf -o /dev/null "http://127.0.0.1:$PORT/Insurance/InsReimbursment.aspx" && break
     kill -0 $site 2>/dev/null || { echo "the site did not start" >&2; exit 1; }
     sleep 1
 done
