@@ -15,7 +15,7 @@ Namespace ASP
         Private Function __BuildControlContentPlaceHolder(ByVal id As String) As ContentPlaceHolder
             Dim ctrl As New ContentPlaceHolder()
             ctrl.ID = id
-            Dim template As ITemplate = CType(Me.ContentTemplates(id), ITemplate)
+            Dim template As ITemplate = Me.ContentTemplates(id)
             If template IsNot Nothing Then
                 template.InstantiateIn(ctrl)
             End If

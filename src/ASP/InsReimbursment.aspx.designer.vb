@@ -343,7 +343,7 @@ Namespace ASP
             Me.UpdatePanel1 = ctrl
             ctrl.ContentTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf Me.__BuildControl__control2))
             ctrl.ID = "UpdatePanel1"
-            If TypeOf CObj(ctrl) Is IAttributeAccessor Then CType(CObj(ctrl), IAttributeAccessor).SetAttribute("style", "margin-top: 10px;")
+            If TypeOf ctrl Is IAttributeAccessor Then CType(ctrl, IAttributeAccessor).SetAttribute("style", "margin-top: 10px;")
             Return ctrl
         End Function
 
